@@ -1,0 +1,10 @@
+SecurityHealth
+OneDrive
+Sidebar
+iTunesHelper
+SunJavaUpdateSched
+Adobe ARM
+RtHDVCpl
+IgfxTray
+HotKeysCmds
+Persistence
