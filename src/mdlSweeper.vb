@@ -327,9 +327,9 @@ Module mdlSweeper
                 Dim my_text As String = sys_NODE.InnerText
                 ' Every node must carry enabled, data and path attributes. A missing one throws
                 ' here, and values already written earlier in the loop stay in place.
-                Dim my_enabled As String = sys_NODE.Attributes.Item("enabled").Value
-                Dim my_data As String = sys_NODE.Attributes.Item("data").Value
-                Dim my_path As String = sys_NODE.Attributes.Item("path").Value
+                Dim my_enabled As String = sys_NODE.Attributes.ItemOf("enabled").Value
+                Dim my_data As String = sys_NODE.Attributes.ItemOf("data").Value
+                Dim my_path As String = sys_NODE.Attributes.ItemOf("path").Value
 
                 'create a registry key object
                 Dim my_regkey As New regkey(my_enabled, my_data, my_path, my_text)
@@ -398,10 +398,10 @@ Module mdlSweeper
             xmlnode.Attributes.Append(xml.CreateAttribute("enabled"))
             xmlnode.Attributes.Append(xml.CreateAttribute("data"))
             xmlnode.Attributes.Append(xml.CreateAttribute("path"))
-            xmlnode.Attributes.Item("enabled").Value = array.enabled
+            xmlnode.Attributes.ItemOf("enabled").Value = array.enabled
             xmlnode.InnerText = array.text
-            xmlnode.Attributes.Item("data").Value = array.data
-            xmlnode.Attributes.Item("path").Value = array.path
+            xmlnode.Attributes.ItemOf("data").Value = array.data
+            xmlnode.Attributes.ItemOf("path").Value = array.path
             xmlElement_LOCAL_MACHINE.AppendChild(xmlnode)
         Next
 
@@ -411,9 +411,9 @@ Module mdlSweeper
             xmlnode.Attributes.Append(xml.CreateAttribute("enabled"))
             xmlnode.Attributes.Append(xml.CreateAttribute("data"))
             xmlnode.Attributes.Append(xml.CreateAttribute("path"))
-            xmlnode.Attributes.Item("enabled").Value = array.enabled
-            xmlnode.Attributes.Item("data").Value = array.data
-            xmlnode.Attributes.Item("path").Value = array.path
+            xmlnode.Attributes.ItemOf("enabled").Value = array.enabled
+            xmlnode.Attributes.ItemOf("data").Value = array.data
+            xmlnode.Attributes.ItemOf("path").Value = array.path
             xmlnode.InnerText = array.text
             xmlElement_CURRENT_USER.AppendChild(xmlnode)
         Next
@@ -425,9 +425,9 @@ Module mdlSweeper
                 xmlnode.Attributes.Append(xml.CreateAttribute("enabled"))
                 xmlnode.Attributes.Append(xml.CreateAttribute("data"))
                 xmlnode.Attributes.Append(xml.CreateAttribute("path"))
-                xmlnode.Attributes.Item("enabled").Value = array_item(3)
-                xmlnode.Attributes.Item("data").Value = array_item(1)
-                xmlnode.Attributes.Item("path").Value = array_item(2)
+                xmlnode.Attributes.ItemOf("enabled").Value = array_item(3)
+                xmlnode.Attributes.ItemOf("data").Value = array_item(1)
+                xmlnode.Attributes.ItemOf("path").Value = array_item(2)
                 xmlnode.InnerText = array_item(0)
                 xmlElement_HDD.AppendChild(xmlnode)
             Next
