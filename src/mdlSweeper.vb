@@ -287,7 +287,7 @@ Module mdlSweeper
             ' Each startup file is stored as {file name, directory, directory, "true"}.
             ' backupRegistry reads index 0 as text, 1 as data, 2 as path and 3 as enabled, so both
             ' places must keep this order.
-            Dim values() As String = {entry.ToString(), filePath, filePath, "true"}
+            Dim values() As String = {entry.Name, filePath, filePath, "true"}
             alHDD.Add(values)
 
             ' Startup folder files are always shown as Safe. They are not checked against either
@@ -295,7 +295,7 @@ Module mdlSweeper
             Dim grayOne As String = "Safe"
             Dim filePath1 = filePath
             If addToResultWindow = True Then
-                frmResult.dgResults.Rows.Add(entry.ToString(), grayOne, filePath1, filePath1)
+                frmResult.dgResults.Rows.Add(entry.Name, grayOne, filePath1, filePath1)
                 frmResult.lblItemCount.Text = (frmResult.lblItemCount.Text() + 1)
             End If
 
@@ -365,7 +365,7 @@ Module mdlSweeper
             If entry.Extension = ".ws" Then
                 ' Inserting at index 0 lists the files in the reverse of the order GetFiles
                 ' returned them.
-                frmRestore.lbRestorePoints.Items.Insert(0, entry.ToString)
+                frmRestore.lbRestorePoints.Items.Insert(0, entry.Name)
             End If
         Next
 
