@@ -10,8 +10,9 @@ Public Class frmUserFilter
         ' Cleared on every confirm, so a cancel from an earlier run does not carry over.
         canceledMidClean = False
 
-        ' Hidden rather than closed, so the form and its rows stay available.
-        Me.Hide()
+        ' Closing ends ShowDialog and enables the other windows again. A form shown with ShowDialog
+        ' is not disposed by Close, so the form and its rows stay available.
+        Me.Close()
 
         Return
 
@@ -39,11 +40,11 @@ Public Class frmUserFilter
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
-        ' Cancel hides this form and the progress form, then shows the main screen again.
+        ' Cancel closes this form, hides the progress form, then shows the main screen again.
         canceledMidClean = True
         updateLogFile("Clean canceled by user")
 
-        Me.Hide()
+        Me.Close()
         frmProgress.Hide()
         frmMain.Visible = True
         Return
