@@ -255,7 +255,7 @@ Module mdlSweeper
 
                 'add to result table if specified
                 If addToResultWindow = True Then
-                    frmResult.dgResults.Rows.Add(regvalue, t, s, e.data)
+                    frmResult.dgResults.Rows.Add(regvalue, t, e.data, s)
                     ' The label text is converted to a number by late binding, so it must hold a
                     ' number. processClean sets it to 0 before scanning.
                     frmResult.lblItemCount.Text = (frmResult.lblItemCount.Text() + 1)
