@@ -519,10 +519,10 @@ Module mdlSweeper
 
         ' This strips the hive name. For
         ' "HKEY_CURRENT_USER\SOFTWARE\Microsoft\Windows\CurrentVersion\Run", base is 18 and path
-        ' becomes "SOFTWARE\Microsoft\Windows\CurrentVersion\Run\". The path argument passed in is
-        ' always overwritten here.
+        ' becomes "SOFTWARE\Microsoft\Windows\CurrentVersion\Run", as the scan spells it. The path
+        ' argument passed in is always overwritten here.
         base = entry.path.IndexOf("\") + 1
-        path = entry.path.Substring(base, entry.path.Length - base) & "\"
+        path = entry.path.Substring(base, entry.path.Length - base)
 
         If entry.base = "HKEY_LOCAL_MACHINE" Then   'if registry entry is on the local machine
             baseKey = Registry.LocalMachine             'define access to the HKLM
@@ -545,7 +545,7 @@ Module mdlSweeper
     Public Function insertRegistryValue(ByVal entry As regkey)
         Dim baseKey As RegistryKey, grabKey As RegistryKey, base As Integer, path As String
         base = entry.path.IndexOf("\") + 1
-        path = entry.path.Substring(base, entry.path.Length - base) & "\"
+        path = entry.path.Substring(base, entry.path.Length - base)
 
         If entry.base = "HKEY_LOCAL_MACHINE" Then   'if registry entry is on the local machine
             baseKey = Registry.LocalMachine             'define access to the HKLM
