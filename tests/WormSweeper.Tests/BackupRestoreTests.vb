@@ -51,4 +51,29 @@ Public Class BackupRestoreTests
         Assert.Equal({"Backup sucessfully restored!"}, shown)
         Assert.Equal("C:\restored.exe", RunValue("wsRestored"))
     End Sub
+
+    <Fact>
+    Public Sub RestoreListsOnlyBackupFilesAndRefusesAnInvalidChoice()
+        IO.File.WriteAllText(BACKUP_DIR & "notes.txt", "")
+        IO.File.WriteAllText(BACKUP_DIR & "broken.ws", "<WormSweeper><HKEY_CURRENT_USER><regkey enabled=""true"" path=""HKEY_CURRENT_USER\" & RunKey & """>wsBroken</regkey></HKEY_CURRENT_USER></WormSweeper>")
+        Dim listed As Object() = Nothing
+        Dim shown As List(Of String) = Nothing
+
+        OnFormsThread(Sub()
+                          Press(Forms.frmMain.btnRestore)
+                          Dim restore As frmRestore = Forms.frmRestore
+                          listed = restore.lbRestorePoints.Items.Cast(Of Object)().ToArray()
+                          shown = Answering(Nothing, Sub()
+                                                         Raise(restore.lbRestorePoints, "OnDoubleClick", EventArgs.Empty)
+                                                         restore.lbRestorePoints.SelectedIndex = 0
+                                                         ' The entry has no data attribute.
+                                                         Raise(restore.lbRestorePoints, "OnDoubleClick", EventArgs.Empty)
+                                                     End Sub)
+                          Press(restore.btnDone)
+                      End Sub)
+
+        Assert.Equal({"broken.ws"}, listed)
+        Assert.Equal({"Must select a valid backup file", "Must select a valid backup file"}, shown)
+        Assert.Null(RunValue("wsBroken"))
+    End Sub
 End Class

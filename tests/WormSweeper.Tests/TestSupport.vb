@@ -5,24 +5,31 @@
 ' one thread. frmMain's Load, the platform check, is taken off its default instance before it is
 ' shown: the tests begin behind it, as if the program had started on a supported system.
 Friend Module FormsThread
-    Private ReadOnly work As New System.Collections.Concurrent.BlockingCollection(Of Action)()
-    Private ReadOnly worker As Threading.Thread = StartWorker()
+    Private ReadOnly work As System.Collections.Concurrent.BlockingCollection(Of Action) = StartWorker()
+    Private started As Boolean
 
-    Private Function StartWorker() As Threading.Thread
+    ' The thread reaches the queue through its own closure, not this module's fields, which are
+    ' still being set while it starts.
+    Private Function StartWorker() As System.Collections.Concurrent.BlockingCollection(Of Action)
+        Dim queue As New System.Collections.Concurrent.BlockingCollection(Of Action)()
         Dim thread As New Threading.Thread(
             Sub()
-                Dim main As frmMain = Forms.frmMain
-                GetType(Form).GetEvent("Load").RemoveEventHandler(main, [Delegate].CreateDelegate(GetType(EventHandler), main, "frmMain_Load"))
-                main.Show()
-                For Each item As Action In work.GetConsumingEnumerable()
+                For Each item As Action In queue.GetConsumingEnumerable()
                     item()
                 Next
             End Sub)
         thread.IsBackground = True
         thread.SetApartmentState(Threading.ApartmentState.STA)
         thread.Start()
-        Return thread
+        Return queue
     End Function
+
+    Private Sub StartBehindThePlatformCheck()
+        Dim main As frmMain = Forms.frmMain
+        GetType(Form).GetEvent("Load").RemoveEventHandler(main, [Delegate].CreateDelegate(GetType(EventHandler), main, "frmMain_Load"))
+        main.Show()
+        started = True
+    End Sub
 
     ' The program's default form instances on this thread, as its own code reaches them.
     ReadOnly Property Forms As Global.WormSweeper.My.MyProject.MyForms
@@ -37,6 +44,7 @@ Friend Module FormsThread
         Using finished As New Threading.ManualResetEventSlim()
             work.Add(Sub()
                          Try
+                             If Not started Then StartBehindThePlatformCheck()
                              body()
                          Catch ex As Exception
                              failure = ex
@@ -152,7 +160,7 @@ Public MustInherit Class SweeperTest
                 key.DeleteValue(name, False)
             Next
         End Using
-        If createdKey IsNot Nothing Then Registry.CurrentUser.DeleteSubKeyTree(createdKey)
+        If createdKey IsNot Nothing Then Registry.CurrentUser.DeleteSubKeyTree(createdKey, False)
         IO.Directory.Delete(Folder, True)
     End Sub
 End Class
