@@ -146,7 +146,7 @@ Public MustInherit Class SweeperTest
 
     Protected Function RunValue(name As String) As Object
         Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(RunKey)
-            Return key.GetValue(name)
+            Return If(key Is Nothing, Nothing, key.GetValue(name))
         End Using
     End Function
 
