@@ -262,6 +262,7 @@ Module mdlSweeper
                 End If
 
             Next
+            grabKey.Close()
 
             Return True
         Catch ex As Exception
@@ -559,6 +560,7 @@ Module mdlSweeper
         ' Passing a String makes SetValue write a REG_SZ value, replacing any value with the same
         ' name whatever its earlier kind.
         grabKey.SetValue(entry.text, entry.data)
+        grabKey.Close()
 
         Return True
     End Function
