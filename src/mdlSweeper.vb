@@ -293,10 +293,8 @@ Module mdlSweeper
 
             ' Startup folder files are always shown as Safe. They are not checked against either
             ' archive and are never added to grayArea or detectedMalicious.
-            Dim grayOne As String = "Safe"
-            Dim filePath1 = filePath
             If addToResultWindow = True Then
-                frmResult.dgResults.Rows.Add(entry.Name, grayOne, filePath1, filePath1)
+                frmResult.dgResults.Rows.Add(entry.Name, "Safe", filePath, filePath)
                 frmResult.lblItemCount.Text = (frmResult.lblItemCount.Text() + 1)
             End If
 
@@ -478,8 +476,6 @@ Module mdlSweeper
         frmUserFilter.lblItemCount.Text = 0
         frmProgress.pBar.Value = 0
 
-        Dim xml As New Xml.XmlDocument()
-
         'grab registry information
         Call extractRegKeys(True)
 
@@ -605,7 +601,6 @@ Module mdlSweeper
     'update log file   
     Public Sub updateLogFile(ByVal update)
         Try
-            Dim file As Byte() = New System.Text.UTF8Encoding(True).GetBytes(update)
             ' Each log line reads "Worm Sweeper (<current time>) - <message>".
             IO.File.AppendAllText(LOG_DIR, "Worm Sweeper (" + Now.ToString + ") - " + update + vbNewLine)
         Catch
