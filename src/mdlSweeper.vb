@@ -86,8 +86,8 @@ Module mdlSweeper
             For Each entry As String In ArchiveSafeList
                 archiveSafe.Add(entry)
             Next
-            For Each entry1 As String In ArchiveRemoveList
-                archiveRemove.Add(entry1)
+            For Each entry As String In ArchiveRemoveList
+                archiveRemove.Add(entry)
             Next
         Catch
             MsgBox("Error accessing Worm Sweeper archives.", vbCritical, "Worm Sweeper")
@@ -197,18 +197,18 @@ Module mdlSweeper
         'add to appropriate extracted registry items from local machine
         Dim baseKey As RegistryKey
         Dim grabKey As RegistryKey
-        Dim temp As ArrayList
+        Dim hiveEntries As ArrayList
 
         If regType = "HKEY_LOCAL_MACHINE" Then
             baseKey = Registry.LocalMachine     'define access to the HKLM
             ' OpenSubKey is outside the Try, so an access error here reaches the caller. A missing
             ' key returns Nothing, which GetValueNames then turns into an exception caught below.
             grabKey = baseKey.OpenSubKey(regPath, True)  'open subkeys & set write capability to true
-            temp = array_LOCAL_MACHINE
+            hiveEntries = array_LOCAL_MACHINE
         ElseIf regType = "HKEY_CURRENT_USER" Then
             baseKey = Registry.CurrentUser     'define access to the HKCU
             grabKey = baseKey.OpenSubKey(regPath, True)  'open subkeys & set write capability to true
-            temp = array_CURRENT_USER
+            hiveEntries = array_CURRENT_USER
         End If
 
         Try
@@ -216,10 +216,10 @@ Module mdlSweeper
 
             For Each regvalue As String In arrayofvalues
                 Dim e As regkey     'temp variable for each valid value
-                Dim t, s As String
+                Dim status, keyPath As String
 
-                t = ""
-                s = ""
+                status = ""
+                keyPath = ""
 
                 'skip any invalid entries
                 If (regvalue = "" Or regvalue = " ") = True Then
@@ -230,24 +230,24 @@ Module mdlSweeper
                 If archiveRemove.IndexOf(regvalue) = -1 Then
 
                     If archiveSafe.IndexOf(regvalue) = -1 Then
-                        t = "Unknown"
-                        s = regType + "\" + regPath
+                        status = "Unknown"
+                        keyPath = regType + "\" + regPath
                         'add reg item to the array list of registry items which we are unaware about (GRAY AREA)
                         e = New regkey("true", grabKey.GetValue(regvalue), regType + "\" + regPath, regvalue)
-                        temp.Add(e)
+                        hiveEntries.Add(e)
                         grayArea.Add(e)
                     Else
-                        t = "Safe"
-                        s = regType + "\" + regPath
-                        'add reg item to the temp arraylist which stores (SAFE ITEMS)
+                        status = "Safe"
+                        keyPath = regType + "\" + regPath
+                        'add reg item to the hive's list which stores (SAFE ITEMS)
                         e = New regkey("true", grabKey.GetValue(regvalue), regType + "\" + regPath, regvalue)
-                        temp.Add(e)
+                        hiveEntries.Add(e)
                     End If
 
                 Else
                     updateLogFile("Malicious program found: " & regvalue)
-                    t = "Malicious"
-                    s = regType + "\" + regPath
+                    status = "Malicious"
+                    keyPath = regType + "\" + regPath
                     'add reg item to (MALICIOUS AREA)
                     e = New regkey("false", grabKey.GetValue(regvalue), regType + "\" + regPath, regvalue)
                     detectedMalicious.Add(e)
@@ -255,7 +255,7 @@ Module mdlSweeper
 
                 'add to result table if specified
                 If addToResultWindow = True Then
-                    frmResult.dgResults.Rows.Add(regvalue, t, e.data, s)
+                    frmResult.dgResults.Rows.Add(regvalue, status, e.data, keyPath)
                     ' The label text is converted to a number by late binding, so it must hold a
                     ' number. processClean sets it to 0 before scanning.
                     frmResult.lblItemCount.Text = (frmResult.lblItemCount.Text() + 1)
