@@ -1,6 +1,6 @@
 Public Class frmRestore
 
-    Private Sub frmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRestore_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub btnDone_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.MouseEnter

@@ -44,7 +44,7 @@ Public Class frmSplash
 
     Private Sub showWebsite()
         ' Process.Start given a URL opens it in the default browser.
-        System.Diagnostics.Process.Start(("http://www.game-site.example"))
+        System.Diagnostics.Process.Start("http://www.game-site.example")
     End Sub
 
 End Class

@@ -16,7 +16,7 @@ Public Class frmUnsupported
     End Sub
 
     ''' <summary>
-    ''' Any close, including the title-bar X, ends the whole application, so the game cannot go on.
+    ''' Any close, including the title-bar X, ends the whole application, so the program cannot go on.
     ''' </summary>
     Private Sub frmUnsupported_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         End
